@@ -40,7 +40,7 @@ namespace CalculadoraBasica
                     Console.WriteLine("Para reintentar digite 1\n Para finaliza cualquier otro número.");
                     tab = int.Parse(Console.ReadLine());
                 }
-                catch (FormatException)
+                catch (Exception e) when (e is FormatException || e is OverflowException)
                 {
                     Console.WriteLine("Error. Solo se permiten número.");
                     tab = 1;

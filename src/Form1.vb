@@ -73,6 +73,9 @@ Public Class Form1
 
     'Punto
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        ' A number takes one point, and a point typed first reads as 0.
+        If Num.Contains(Button11.Text) Then Return
+        If Num = "" Then Num = "0"
         Num = Num & Button11.Text
         lblScreen.Text = Num
     End Sub
@@ -82,10 +85,16 @@ Public Class Form1
     'Función de Operadores
 
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        ' A number typed after a pending operator works that operation out first, so
+        ' 2 + 3 * 4 = gives 20.
+        If Num <> "" AndAlso ope <> "" Then
+            Button17_Click(sender, e)
+            v1 = res
+        End If
         If Num <> "" Then
             ' v1 is replaced only when digits were typed; otherwise the earlier v1 stays as the
             ' left operand.
-            v1 = Convert.ToDouble(Num)
+            v1 = Convert.ToDouble(Num, CultureInfo.InvariantCulture)
         End If
         v2 = 0
         ope = "+"
@@ -94,8 +103,12 @@ Public Class Form1
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        If Num <> "" AndAlso ope <> "" Then
+            Button17_Click(sender, e)
+            v1 = res
+        End If
         If Num <> "" Then
-            v1 = Convert.ToDouble(Num)
+            v1 = Convert.ToDouble(Num, CultureInfo.InvariantCulture)
         End If
         v2 = 0
         ope = "-"
@@ -103,8 +116,12 @@ Public Class Form1
     End Sub
 
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
+        If Num <> "" AndAlso ope <> "" Then
+            Button17_Click(sender, e)
+            v1 = res
+        End If
         If Num <> "" Then
-            v1 = Convert.ToDouble(Num)
+            v1 = Convert.ToDouble(Num, CultureInfo.InvariantCulture)
         End If
         v2 = 0
         ope = "/"
@@ -112,8 +129,12 @@ Public Class Form1
     End Sub
 
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        If Num <> "" AndAlso ope <> "" Then
+            Button17_Click(sender, e)
+            v1 = res
+        End If
         If Num <> "" Then
-            v1 = Convert.ToDouble(Num)
+            v1 = Convert.ToDouble(Num, CultureInfo.InvariantCulture)
         End If
         v2 = 0
         ope = "*"
@@ -124,7 +145,7 @@ Public Class Form1
         If Num <> "" Then
             ' With nothing typed after the operator, v2 keeps the 0 set by the operator button, so
             ' "5 + =" shows 5.
-            v2 = Convert.ToDouble(Num)
+            v2 = Convert.ToDouble(Num, CultureInfo.InvariantCulture)
         End If
         lblScreen.Text = ejecutoCalculo(ope)
         ' The result lives only on the screen; the operands are zeroed so the next entry starts

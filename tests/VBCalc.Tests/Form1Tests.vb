@@ -24,11 +24,22 @@ Public Class Form1Tests
     <Fact>
     Public Sub DigitsAndPointShowWhatWasTyped()
         Assert.Equal("12.5", Press("12.5"))
+        ' A second point is ignored, and a point typed first reads as 0.
+        Assert.Equal("1.5", Press("1..5"))
+        Assert.Equal("5", Press(".+5="))
     End Sub
 
     <Fact>
     Public Sub EqualsShowsTheResult()
         Assert.Equal("15.5", Press("12.5+3="))
+        ' The point is read as a decimal point whatever the culture.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Assert.Equal("3", Press("1.5*2="))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
@@ -48,6 +59,8 @@ Public Class Form1Tests
         Assert.Equal("0", Press("7="))
         ' A second operator replaces the first and keeps the left operand.
         Assert.Equal("2", Press("5+-3="))
+        ' A second operator after a number works out the pending one first.
+        Assert.Equal("20", Press("2+3*4="))
         ' After =, the next calculation starts from 0, not from the result.
         Assert.Equal("4", Press("2+3=+4="))
     End Sub

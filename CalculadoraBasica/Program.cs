@@ -7,7 +7,7 @@ namespace CalculadoraBasica
         static void Main(string[] args)
         {
             Calculadora cl = new Calculadora();
-            int tab = 0;
+            int reintentar = 0;
             do
             {
                 try
@@ -38,16 +38,16 @@ namespace CalculadoraBasica
                             break;
                     }
                     Console.WriteLine("Para reintentar digite 1\n Para finaliza cualquier otro número.");
-                    tab = int.Parse(Console.ReadLine());
+                    reintentar = int.Parse(Console.ReadLine());
                 }
                 catch (Exception e) when (e is FormatException || e is OverflowException)
                 {
                     Console.WriteLine("Error. Solo se permiten número.");
-                    tab = 1;
+                    reintentar = 1;
                 }
                 
             }
-            while (tab == 1);
+            while (reintentar == 1);
             Console.ReadKey();
         }
     }

@@ -160,7 +160,7 @@ Public Class Form1
     'Ejecutamos el cálculo
 
     Public Function ejecutoCalculo(ByVal o As String) As String
-        Dim resultado As String = 0
+        Dim resultado As String = "0"
 
         ' An empty or unset operator matches no case, so the "0" set above is returned.
         Select Case o
